@@ -1,0 +1,2 @@
+<%@ Page Inherits="sitio._Default" AutoEventWireup="false" %>
+<form runat="server"></form>

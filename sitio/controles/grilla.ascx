@@ -1,0 +1,2 @@
+<%@ Control Inherits="samm_controles.controles_grilla" %>
+<asp:GridView ID="grd_datos" runat="server"/>
