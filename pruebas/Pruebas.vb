@@ -1,4 +1,3 @@
-''' <summary>Pruebas por HTTP sobre datos.sql</summary>
 Public Class Pruebas
     Shared cli As New HttpClient
     Const str_url = "http://127.0.0.1:8080/?control=~/controles/"
@@ -7,7 +6,6 @@ Public Class Pruebas
         Return cli.GetStringAsync(str_url & p_str).Result
     End Function
 
-    ''' <summary>Envia el formulario; los campos vacios toman los valores</summary>
     Function f_str_post(p_str As String, ParamArray p_str_valores() As String) As String
         Dim campos As New Dictionary(Of String, String), valores As New Queue(Of String)(p_str_valores)
         For Each m As Match In Regex.Matches(f_str_get(p_str), "name=""(\S+)""[^>]*?(value=""(\S*)""|>)")
@@ -19,7 +17,7 @@ Public Class Pruebas
     <Theory>
     <InlineData("general/valorLista.ascx&id=2", "Lista B", "Lista A")>
     <InlineData("general/bocadillo.ascx", "bocadillo", "Lista")>
-    <InlineData("equ/inc/pendientesCampana.ascx&id=1", "Bomba", "Motor|Compresor|Valvula")>
+    <InlineData("equ/inc/pendientesCampana.ascx&id=1", "Bomba", "Motor|Grua|Pala")>
     <InlineData("equ/pop/registrarParametros.ascx&p=1|1", "<td>Presion</td><td>7</td>", "Caudal")>
     <InlineData("equ/pop/registrarParametros.ascx&p=1", "Caudal", "Nivel")>
     Sub s_listar(p_str As String, p_str_esta As String, p_str_noEsta As String)

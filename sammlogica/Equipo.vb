@@ -7,7 +7,7 @@ Public Class Equipo
 
     ''' <summary>Variables del grupo (0: todas) con su ultimo valor</summary>
     Public Shared Function f_dtt_variables(p_int_idEquipo As Integer, p_int_idGrupo As Integer) As DataTable
-        Return datos.f_dtt_consultar("SELECT id,nombre,(SELECT valor FROM lectura WHERE id_variable=v.id ORDER BY id DESC LIMIT 1) AS valor FROM variable v WHERE id_equipo=? AND ? IN (0,id_grupo) ORDER BY id", p_int_idEquipo, p_int_idGrupo)
+        Return datos.f_dtt_consultar("SELECT *,(SELECT valor FROM lectura WHERE id_variable=v.id ORDER BY id DESC LIMIT 1) AS valor FROM variable v WHERE id_equipo=? AND ? IN (0,id_grupo) ORDER BY id", p_int_idEquipo, p_int_idGrupo)
     End Function
 
     Public Shared Sub s_registrarLectura(p_int_idVariable As Integer, p_int_idOrden As Integer, p_str_valor As String)
