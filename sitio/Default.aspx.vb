@@ -3,6 +3,7 @@ Public Class _Default
     Inherits Page
 
     Sub s_cargar() Handles Me.Init
+        If Request("control") = "" Then Return
         Dim ctl As Object = LoadControl(Request("control"))
         Dim lst = TryCast(ctl, samm_controles.controles_general_valorLista)
         Form.Controls.Add(ctl)
