@@ -33,7 +33,7 @@ Partial Public Class controles_general_valorLista
     '''</remarks>
     Protected Shadows ReadOnly Property ApplicationInstance() As Global.System.Web.HttpApplication
         Get
-            Return CType(Me.Context.ApplicationInstance, Global.System.Web.HttpApplication)
+            Return Me.Context.ApplicationInstance
         End Get
     End Property
 End Class
